@@ -1,0 +1,7 @@
+Partial Class RigDataSet
+    Partial Class RigTableDataTable
+
+
+    End Class
+
+End Class
