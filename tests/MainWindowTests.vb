@@ -22,4 +22,42 @@ Public Class MainWindowTests
         timer.Dispose()
         Assert.Equal("Mirror Carp", shown)
     End Sub
+
+    <Fact>
+    Public Sub CatchRecordsAreAddedEditedDeletedAndKeptAfterARestart()
+        Dim main As Form1 = StartWithNewDatabase()
+        main.BindingNavigatorAddNewItem.PerformClick()
+        main.TextBox8.Text = "Tench"
+        main.CarpAnglerTableBindingNavigatorSaveItem.PerformClick()
+        main.TextBox9.Text = "Caught at dawn"
+        main.CarpAnglerTableBindingNavigatorSaveItem.PerformClick()
+        main.BindingNavigatorAddNewItem.PerformClick()
+        main.TextBox8.Text = "Bream"
+        main.CarpAnglerTableBindingNavigatorSaveItem.PerformClick()
+
+        main = Restart()
+        Assert.Equal(2, main.CarpAnglerTableBindingSource.Count)
+        Assert.Equal("Tench", main.TextBox8.Text)
+        Assert.Equal("Caught at dawn", main.TextBox9.Text)
+        main.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Equal("Bream", main.TextBox8.Text)
+        main.BindingNavigatorDeleteItem.PerformClick()
+        main.CarpAnglerTableBindingNavigatorSaveItem.PerformClick()
+
+        main = Restart()
+        Assert.Equal(1, main.CarpAnglerTableBindingSource.Count)
+        Assert.Equal("Tench", main.TextBox8.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheMainWindowOpensTheFishDatabaseScreen()
+        StartWithNewDatabase()
+        Assert.True(OpenFish().Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TheMainWindowOpensTheLocationDatabaseScreen()
+        StartWithNewDatabase()
+        Assert.True(OpenLocation().Visible)
+    End Sub
 End Class

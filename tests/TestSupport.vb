@@ -80,8 +80,11 @@ Friend Module TestSupport
                 If said.Count <= answers.Length Then answers(said.Count - 1)(box) Else Cancel(box)
             End Sub
         timer.Start()
-        act()
-        timer.Dispose()
+        Try
+            act()
+        Finally
+            timer.Dispose()
+        End Try
         Return said
     End Function
 
