@@ -1,11 +1,11 @@
 ''' <summary>
-''' Two parts of the .NET data binding that the forms rest on and that Mono's Windows Forms leaves undone.
-''' Its ContainerControl.Validate does nothing and its BindingSource.EndEdit reads no control, so a save
-''' missed what was typed or copied in: each form's Validate here has every bound control hand its value to
-''' the current record, as Validate and EndEdit do together on .NET. Its Binding cannot turn the DBNull of a
-''' record without a picture into no picture, and then stopped filling the other controls:
-''' DBNullConverter gives the PictureBox Nothing. And its BindingSource.AddNew
-''' leaves the current record where it was, so the navigator's "Add new" now moves to the added one.
+''' Parts of the .NET data binding that the three forms rest on and that Mono's Windows Forms leaves undone.
+''' Its ContainerControl.Validate does nothing, and neither BindingSource.EndEdit nor a move to another record
+''' reads the controls, so a save or a move lost what was typed or copied in: each form's Validate here has
+''' every bound control hand its value to the current record, and runs before the navigator moves. Its
+''' BindingSource.AddNew leaves the current record where it was: the added record becomes the current one.
+''' Its Binding cannot turn the DBNull of a record without a picture into no picture, and then stops filling
+''' the other controls: DBNullConverter gives the PictureBox Nothing.
 ''' </summary>
 Friend Class DBNullConverter
     Inherits System.ComponentModel.TypeConverter
@@ -37,6 +37,10 @@ Partial Class Form1
     Private Sub CarpAnglerTableBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles CarpAnglerTableBindingSource.ListChanged
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.CarpAnglerTableBindingSource.Position = e.NewIndex
     End Sub
+
+    Private Sub BindingNavigator_Moving(ByVal sender As Object, ByVal e As EventArgs) Handles BindingNavigatorAddNewItem.Click, BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMoveLastItem.Click
+        Me.Validate()
+    End Sub
 End Class
 
 Partial Class FrmFish
@@ -51,6 +55,10 @@ Partial Class FrmFish
     Private Sub FishTableBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles FishTableBindingSource.ListChanged
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.FishTableBindingSource.Position = e.NewIndex
     End Sub
+
+    Private Sub BindingNavigator_Moving(ByVal sender As Object, ByVal e As EventArgs) Handles BindingNavigatorAddNewItem.Click, BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMoveLastItem.Click
+        Me.Validate()
+    End Sub
 End Class
 
 Partial Class FrmLocation
@@ -64,5 +72,9 @@ Partial Class FrmLocation
 
     Private Sub LocationTableBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles LocationTableBindingSource.ListChanged
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.LocationTableBindingSource.Position = e.NewIndex
+    End Sub
+
+    Private Sub BindingNavigator_Moving(ByVal sender As Object, ByVal e As EventArgs) Handles BindingNavigatorAddNewItem.Click, BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMoveLastItem.Click
+        Me.Validate()
     End Sub
 End Class

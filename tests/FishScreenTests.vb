@@ -52,20 +52,14 @@ Public Class FishScreenTests
     End Sub
 
     <Fact>
-    Public Sub PastingWithNoBitmapOnTheClipboardLeavesThePictureEmpty()
+    Public Sub PastingLeavesAnEmptyPictureEmptyAndAsksBeforeOverwritingOne()
         StartWithNewDatabase()
         Dim fish As FrmFish = OpenFish()
         ' Mono's clipboard carries text but no bitmaps.
         Clipboard.SetText("no picture")
-        Dim said As List(Of String) = Answering(Sub() fish.Button5.PerformClick())
-        Assert.Empty(said)
+        Assert.Empty(Answering(Sub() fish.Button5.PerformClick()))
         Assert.Null(fish.PictureBox2.Image)
-    End Sub
 
-    <Fact>
-    Public Sub PastingOverAPictureAsksFirstAndCancelKeepsIt()
-        StartWithNewDatabase()
-        Dim fish As FrmFish = OpenFish()
         Dim picture As Image = Image.FromFile(PictureFile(Color.Red))
         fish.PictureBox2.Image = picture
         Dim said As List(Of String) = Answering(Sub() fish.Button5.PerformClick(), AddressOf Cancel)
@@ -93,7 +87,7 @@ Public Class FishScreenTests
     End Sub
 
     <Fact>
-    Public Sub RemovingAskesFirstCancelKeepsThePictureAndNoPictureIsNothingToDelete()
+    Public Sub RemovingAsksFirstCancelKeepsThePictureAndNoPictureIsNothingToDelete()
         StartWithNewDatabase()
         Dim fish As FrmFish = OpenFish()
         Dim said As List(Of String) = Answering(Sub() fish.Button4.PerformClick(), AddressOf Ok, AddressOf Ok)
@@ -106,9 +100,13 @@ Public Class FishScreenTests
     End Sub
 
     <Fact>
-    Public Sub TheWebSearchStartsTheBrowserWithTheSpeciesEscaped()
+    Public Sub TheWebSearchStartsTheBrowserWithTheSpeciesEscapedOrSaysThatNoSpeciesIsSelected()
         StartWithNewDatabase()
         Dim fish As FrmFish = OpenFish()
+        Dim said As List(Of String) = Nothing
+        Assert.Empty(BrowserAddresses(Sub() said = Answering(Sub() fish.Button2.PerformClick(), AddressOf Ok)))
+        Assert.Equal({"No Fish Species Selected in Species Box"}, said)
+
         fish.BindingNavigatorAddNewItem.PerformClick()
         fish.TextBox8.Text = "Common Carp & Tench"
         Assert.Equal({"http://images.google.co.uk/images?hl=en&q=Common%20Carp%20%26%20Tench&btnG=Search+Images&gbv=2"},
@@ -116,12 +114,28 @@ Public Class FishScreenTests
     End Sub
 
     <Fact>
-    Public Sub TheWebSearchWithNoSpeciesSaysSoAndStartsNoBrowser()
+    Public Sub ARecordWithoutAPictureShowsNoneAndKeepsNoneWhenSaved()
         StartWithNewDatabase()
         Dim fish As FrmFish = OpenFish()
-        Dim said As List(Of String) = Nothing
-        Assert.Empty(BrowserAddresses(Sub() said = Answering(Sub() fish.Button2.PerformClick(), AddressOf Ok)))
-        Assert.Equal({"No Fish Species Selected in Species Box"}, said)
+        fish.BindingNavigatorAddNewItem.PerformClick()
+        fish.TextBox8.Text = "Chub"
+        fish.PictureBox2.Image = Image.FromFile(PictureFile(Color.Red))
+        fish.BindingNavigatorAddNewItem.PerformClick()
+        fish.TextBox8.Text = "Dace"
+        fish.FishTableBindingNavigatorSaveItem.PerformClick()
+
+        Restart()
+        fish = OpenFish()
+        Assert.NotNull(fish.PictureBox2.Image)
+        fish.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Equal("Dace", fish.TextBox8.Text)
+        Assert.Null(fish.PictureBox2.Image)
+        fish.FishTableBindingNavigatorSaveItem.PerformClick()
+
+        Restart()
+        fish = OpenFish()
+        fish.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Null(fish.PictureBox2.Image)
     End Sub
 
     <Fact>
