@@ -5,7 +5,7 @@ Public Class Form1
             Me.CarpAnglerTableBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.CarpAnglerDataSet)
         Catch ex As DBConcurrencyException
-
+            MsgBox("The record could not be saved because another user has changed or deleted it.")
         End Try
     End Sub
 

@@ -8,7 +8,7 @@ Public Class FrmFish
             Me.FishTableBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.FishDataSet)
         Catch ex As DBConcurrencyException
-
+            MsgBox("The record could not be saved because another user has changed or deleted it.")
         End Try
     End Sub
 
@@ -96,7 +96,9 @@ Public Class FrmFish
             Me.FishTableBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.FishDataSet)
         Catch ex As DBConcurrencyException
-
+            ' The screen stays open, so the unsaved edits are not lost.
+            MsgBox("The record could not be saved because another user has changed or deleted it.")
+            Exit Sub
         End Try
 
         Me.Close()
@@ -114,6 +116,7 @@ Public Class FrmFish
             Try
                 System.Diagnostics.Process.Start("IExplore.exe", GoogleStr)
             Catch ex As Exception
+                MsgBox("Could not start the web browser.")
             End Try
         End If
 

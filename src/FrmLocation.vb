@@ -9,7 +9,7 @@ Public Class FrmLocation
             Me.TableAdapterManager.UpdateAll(Me.LocationDataSet)
 
         Catch ex As System.Data.DBConcurrencyException
-        
+            MsgBox("The record could not be saved because another user has changed or deleted it.")
         End Try
 
     End Sub
@@ -109,7 +109,9 @@ Public Class FrmLocation
             Me.TableAdapterManager.UpdateAll(Me.LocationDataSet)
 
         Catch ex As System.Data.DBConcurrencyException
-
+            ' The screen stays open, so the unsaved edits are not lost.
+            MsgBox("The record could not be saved because another user has changed or deleted it.")
+            Exit Sub
         End Try
         Me.Close()
     End Sub
@@ -127,7 +129,7 @@ Public Class FrmLocation
             ' "Lake & Pond" becomes "Lake%20%26%20Pond".
             System.Diagnostics.Process.Start("IExplore.exe", strBegin & Uri.EscapeDataString(TextBox5.Text) & strEnd)
         Catch ex As Exception
-
+            MsgBox("Could not start the web browser.")
         End Try
     End Sub
 
@@ -136,7 +138,7 @@ Public Class FrmLocation
             If TextBox3.Text = "" Then Exit Sub
             System.Diagnostics.Process.Start("IExplore.exe", TextBox3.Text)
         Catch ex As Exception
-            
+            MsgBox("Could not start the web browser.")
         End Try
     End Sub
 End Class

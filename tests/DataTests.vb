@@ -34,20 +34,4 @@ Public Class DataTests
         Assert.Equal(1, read.CarpAnglerTable.Count)
         Assert.Equal(caught.ItemArray, read.CarpAnglerTable(0).ItemArray)
     End Sub
-
-    <Fact>
-    Public Sub SavingARecordThatIsNoLongerInTheDatabaseIsAConcurrencyError()
-        UseNewDatabase()
-        Dim adapter As New FishDataSetTableAdapters.FishTableTableAdapter()
-        Dim first As New FishDataSet()
-        first.FishTable.Rows.Add(Nothing, "Barbel")
-        adapter.Update(first.FishTable)
-        Dim second As New FishDataSet()
-        adapter.Fill(second.FishTable)
-        second.FishTable.Rows(0).Delete()
-        adapter.Update(second.FishTable)
-
-        first.FishTable.Rows(0)("Species") = "Bream"
-        Assert.Throws(Of DBConcurrencyException)(Sub() adapter.Update(first.FishTable))
-    End Sub
 End Class

@@ -26,6 +26,21 @@ Public Class FishScreenTests
     End Sub
 
     <Fact>
+    Public Sub SavingAFishThatAnotherUserDeletedSaysSoAndKeepsTheScreenOpen()
+        StartWithNewDatabase()
+        Dim fish As FrmFish = OpenFish()
+        fish.BindingNavigatorAddNewItem.PerformClick()
+        fish.TextBox8.Text = "Barbel"
+        fish.FishTableBindingNavigatorSaveItem.PerformClick()
+        DeleteAsAnotherUser(New FishDataSetTableAdapters.FishTableTableAdapter())
+        fish.TextBox8.Text = "Bream"
+        Assert.Equal({Conflict}, Answering(Sub() fish.FishTableBindingNavigatorSaveItem.PerformClick(), AddressOf Ok))
+        Assert.Equal({Conflict}, Answering(Sub() fish.Button1.PerformClick(), AddressOf Ok))
+        Assert.False(fish.IsDisposed)
+        Assert.Equal("Bream", fish.TextBox8.Text)
+    End Sub
+
+    <Fact>
     Public Sub APictureFromAFileIsSavedWithTheFishAndShownAfterARestart()
         StartWithNewDatabase()
         Dim fish As FrmFish = OpenFish()

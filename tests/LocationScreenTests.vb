@@ -28,6 +28,21 @@ Public Class LocationScreenTests
     End Sub
 
     <Fact>
+    Public Sub SavingALocationThatAnotherUserDeletedSaysSoAndKeepsTheScreenOpen()
+        StartWithNewDatabase()
+        Dim location As FrmLocation = OpenLocation()
+        location.BindingNavigatorAddNewItem.PerformClick()
+        location.TextBox5.Text = "Canal"
+        location.LocationTableBindingNavigatorSaveItem.PerformClick()
+        DeleteAsAnotherUser(New LocationDataSetTableAdapters.LocationTableTableAdapter())
+        location.TextBox5.Text = "River"
+        Assert.Equal({Conflict}, Answering(Sub() location.LocationTableBindingNavigatorSaveItem.PerformClick(), AddressOf Ok))
+        Assert.Equal({Conflict}, Answering(Sub() location.Button1.PerformClick(), AddressOf Ok))
+        Assert.False(location.IsDisposed)
+        Assert.Equal("River", location.TextBox5.Text)
+    End Sub
+
+    <Fact>
     Public Sub APictureFromAFileIsSavedWithTheLocationAndShownAfterARestart()
         StartWithNewDatabase()
         Dim location As FrmLocation = OpenLocation()

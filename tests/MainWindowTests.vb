@@ -50,6 +50,17 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub SavingACatchThatAnotherUserDeletedSaysSo()
+        Dim main As Form1 = StartWithNewDatabase()
+        main.BindingNavigatorAddNewItem.PerformClick()
+        main.TextBox8.Text = "Tench"
+        main.CarpAnglerTableBindingNavigatorSaveItem.PerformClick()
+        DeleteAsAnotherUser(New CarpAnglerDataSetTableAdapters.CarpAnglerTableTableAdapter())
+        main.TextBox8.Text = "Bream"
+        Assert.Equal({Conflict}, Answering(Sub() main.CarpAnglerTableBindingNavigatorSaveItem.PerformClick(), AddressOf Ok))
+    End Sub
+
+    <Fact>
     Public Sub TheMainWindowOpensTheFishDatabaseScreen()
         StartWithNewDatabase()
         Assert.True(OpenFish().Visible)

@@ -49,6 +49,18 @@ Friend Module TestSupport
         Return Windows.FrmLocation
     End Function
 
+    Friend Const Conflict As String = "The record could not be saved because another user has changed or deleted it."
+
+    ''' <summary>Deletes every record of an adapter's table, as another user of the same database does.</summary>
+    Friend Sub DeleteAsAnotherUser(ByVal adapter As SqliteTableAdapter)
+        Dim table As New DataTable()
+        adapter.Fill(table)
+        For Each row As DataRow In table.Rows
+            row.Delete()
+        Next
+        adapter.Update(table)
+    End Sub
+
     ''' <summary>Writes a small PNG file whose middle pixel has the given colour.</summary>
     Friend Function PictureFile(ByVal color As Color) As String
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
