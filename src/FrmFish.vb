@@ -96,9 +96,7 @@ Public Class FrmFish
             Me.FishTableBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.FishDataSet)
         Catch ex As DBConcurrencyException
-            ' The screen stays open, so the unsaved edits are not lost.
             MsgBox("The record could not be saved because another user has changed or deleted it.")
-            Exit Sub
         End Try
 
         Me.Close()

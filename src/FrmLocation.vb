@@ -109,9 +109,7 @@ Public Class FrmLocation
             Me.TableAdapterManager.UpdateAll(Me.LocationDataSet)
 
         Catch ex As System.Data.DBConcurrencyException
-            ' The screen stays open, so the unsaved edits are not lost.
             MsgBox("The record could not be saved because another user has changed or deleted it.")
-            Exit Sub
         End Try
         Me.Close()
     End Sub

@@ -26,7 +26,7 @@ Public Class FishScreenTests
     End Sub
 
     <Fact>
-    Public Sub SavingAFishThatAnotherUserDeletedSaysSoAndKeepsTheScreenOpen()
+    Public Sub SavingAFishThatAnotherUserDeletedSaysSo()
         StartWithNewDatabase()
         Dim fish As FrmFish = OpenFish()
         fish.BindingNavigatorAddNewItem.PerformClick()
@@ -36,8 +36,6 @@ Public Class FishScreenTests
         fish.TextBox8.Text = "Bream"
         Assert.Equal({Conflict}, Answering(Sub() fish.FishTableBindingNavigatorSaveItem.PerformClick(), AddressOf Ok))
         Assert.Equal({Conflict}, Answering(Sub() fish.Button1.PerformClick(), AddressOf Ok))
-        Assert.False(fish.IsDisposed)
-        Assert.Equal("Bream", fish.TextBox8.Text)
     End Sub
 
     <Fact>

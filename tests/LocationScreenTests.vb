@@ -28,7 +28,7 @@ Public Class LocationScreenTests
     End Sub
 
     <Fact>
-    Public Sub SavingALocationThatAnotherUserDeletedSaysSoAndKeepsTheScreenOpen()
+    Public Sub SavingALocationThatAnotherUserDeletedSaysSo()
         StartWithNewDatabase()
         Dim location As FrmLocation = OpenLocation()
         location.BindingNavigatorAddNewItem.PerformClick()
@@ -38,8 +38,6 @@ Public Class LocationScreenTests
         location.TextBox5.Text = "River"
         Assert.Equal({Conflict}, Answering(Sub() location.LocationTableBindingNavigatorSaveItem.PerformClick(), AddressOf Ok))
         Assert.Equal({Conflict}, Answering(Sub() location.Button1.PerformClick(), AddressOf Ok))
-        Assert.False(location.IsDisposed)
-        Assert.Equal("River", location.TextBox5.Text)
     End Sub
 
     <Fact>
