@@ -56,8 +56,11 @@ Public Class FrmFish
             OpenFileDialog1.Multiselect = False
             OpenFileDialog1.FileName = "" 'Need to clear out previous selects
             If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
-                ' Image.FromFile keeps the file open while the image is in use.
+                ' Image.FromFile keeps the file open while the image is in use, so the one it replaces is
+                ' disposed.
+                Dim oldImage As Image = PictureBox2.Image
                 PictureBox2.Image = Image.FromFile(OpenFileDialog1.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
 
         Catch ex As Exception

@@ -66,8 +66,10 @@ Public Class FrmLocation
             ' name.
             OpenFileDialog1.FileName = ""
             If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-                ' The file stays open while this image is in use.
+                ' The file stays open while this image is in use, so the one it replaces is disposed.
+                Dim oldImage As Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
 
             End If
         Catch ex As Exception
