@@ -38,18 +38,18 @@ Friend Module TestSupport
     End Function
 
     ' Mono's file dialog opens in the folder that it showed last, which may be the build folder of a run that is
-    ' gone, and there it takes no file. So the screens' dialogs open in the temp folder, where the tests' files are.
+    ' gone, and there it takes no file. So the screens' dialogs open in this build folder.
     Friend Function OpenFish() As FrmFish
         Windows.Form1.Button1.PerformClick()
         Application.DoEvents()
-        Windows.FrmFish.OpenFileDialog1.InitialDirectory = Path.GetTempPath()
+        Windows.FrmFish.OpenFileDialog1.InitialDirectory = BuildFolder
         Return Windows.FrmFish
     End Function
 
     Friend Function OpenLocation() As FrmLocation
         Windows.Form1.Button2.PerformClick()
         Application.DoEvents()
-        Windows.FrmLocation.OpenFileDialog1.InitialDirectory = Path.GetTempPath()
+        Windows.FrmLocation.OpenFileDialog1.InitialDirectory = BuildFolder
         Return Windows.FrmLocation
     End Function
 
