@@ -39,8 +39,8 @@ Public Class FrmFish
             PictureBox2.Image = bmap
         Else
             result = MsgBox("Are you sure you want to overwrite the current image?", MsgBoxStyle.OkCancel)
-            ' 2 is the Cancel result; Cancel keeps the current image.
-            If result = 2 Then
+            ' Cancel keeps the current image.
+            If result = vbCancel Then
             Else
                 bmap = Clipboard.GetDataObject.GetData("Bitmap")
                 PictureBox2.Image = bmap
@@ -70,7 +70,7 @@ Public Class FrmFish
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim result As String = ""
         result = MsgBox("If you click OK you will remove the image from the record, if you do not want to do this click CANCEL.", MsgBoxStyle.OkCancel)
-        If result = 2 Then
+        If result = vbCancel Then
 
         Else
             Try
